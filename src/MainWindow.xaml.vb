@@ -1,0 +1,26 @@
+Imports System.Collections.Generic
+Imports System.Windows
+Imports System.Windows.Controls
+Imports System.Windows.Documents
+Imports System.ComponentModel
+Imports Telerik.Windows.Controls
+Imports Telerik.Windows.Data
+''' <summary>
+''' Interaction logic for MainWindow.xaml
+''' </summary>
+Partial Public Class MainWindow
+    Inherits Window
+    Public Sub New()
+        InitializeComponent()
+        Dim _itemList As New List(Of Item)
+        For i = 0 To 9
+            ' Prices run 0, 10, … 90 as i goes from 0 to 9.
+            _itemList.Add(New Item() With {.ID = 1, .Description = "Item" & i, .Price = (i * 10)})
+        Next
+        ' All three grids share one list, so a price change shows in each; List raises no add or
+        ' remove notices.
+        RadGridView1.ItemsSource = _itemList
+        RadGridView2.ItemsSource = _itemList
+        RadGridView3.ItemsSource = _itemList
+    End Sub
+End Class
