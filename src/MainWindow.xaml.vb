@@ -15,7 +15,7 @@ Partial Public Class MainWindow
         Dim _itemList As New List(Of Item)
         For i = 0 To 9
             ' Prices run 0, 10, … 90 as i goes from 0 to 9.
-            _itemList.Add(New Item() With {.ID = i, .Description = "Item" & i, .Price = (i * 10)})
+            _itemList.Add(New Item() With {.ID = i, .Description = "Item" & i, .Price = i * 10})
         Next
         ' All three grids share one list, so a price change shows in each; List raises no add or
         ' remove notices.
