@@ -12,15 +12,15 @@ Partial Public Class MainWindow
     Inherits Window
     Public Sub New()
         InitializeComponent()
-        Dim _itemList As New List(Of Item)
+        Dim itemList As New List(Of Item)
         For i = 0 To 9
             ' Prices run 0, 10, … 90 as i goes from 0 to 9.
-            _itemList.Add(New Item() With {.ID = i, .Description = "Item" & i, .Price = i * 10})
+            itemList.Add(New Item() With {.ID = i, .Description = "Item" & i, .Price = i * 10})
         Next
         ' All three grids share one list, so a price change shows in each; List raises no add or
         ' remove notices.
-        RadGridView1.ItemsSource = _itemList
-        RadGridView2.ItemsSource = _itemList
-        RadGridView3.ItemsSource = _itemList
+        RadGridView1.ItemsSource = itemList
+        RadGridView2.ItemsSource = itemList
+        RadGridView3.ItemsSource = itemList
     End Sub
 End Class
